@@ -75,6 +75,7 @@ Public Class title
     ''' </summary>
     Private Sub syuryo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles syuryo.Click
         editmain.Close()
+        edit1.Close()
         game.Close()
         ready.Close()
         sati.Close()
