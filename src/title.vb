@@ -224,7 +224,7 @@ Public Class title
                     ready.fselecth.Items.Clear()
                     ' In the top half the visitors bat, so the pitcher comes from oh row 9 and the
                     ' batter from ov. For example, djv = 3 gives batter ov(2,0) and next-batter
-                    ' stats ov(3,4) and ov(3,5).
+                    ' stats ov(3,4) and ov(3,5); djv = 9 wraps to row 0 for the next batter.
                     If game.ou.Text = "表" Then
                         For i = 0 To 5000 Step 1
                             If Player(i).DPTeam = game.TNv.Text Then
@@ -246,8 +246,8 @@ Public Class title
                         game.tyouda.Text = ov(Val(game.djv.Text) - 1, 5)
                         game.daritu.Text = ov(Val(game.djv.Text) - 1, 6)
                         game.sansin.Text = ov(Val(game.djv.Text) - 1, 7)
-                        game.nsyuturui.Text = ov(Val(game.djv.Text), 4)
-                        game.ntyouda.Text = ov(Val(game.djv.Text), 5)
+                        game.nsyuturui.Text = ov(Val(game.djv.Text) Mod 9, 4)
+                        game.ntyouda.Text = ov(Val(game.djv.Text) Mod 9, 5)
                     Else
                         For i = 0 To 5000 Step 1
                             If Player(i).DPTeam = game.TNh.Text Then
@@ -268,8 +268,8 @@ Public Class title
                         game.tyouda.Text = oh(Val(game.djh.Text) - 1, 5)
                         game.daritu.Text = oh(Val(game.djh.Text) - 1, 6)
                         game.sansin.Text = oh(Val(game.djh.Text) - 1, 7)
-                        game.nsyuturui.Text = oh(Val(game.djh.Text), 4)
-                        game.ntyouda.Text = oh(Val(game.djh.Text), 5)
+                        game.nsyuturui.Text = oh(Val(game.djh.Text) Mod 9, 4)
+                        game.ntyouda.Text = oh(Val(game.djh.Text) Mod 9, 5)
                     End If
                     For i = 0 To 99 Step 1
                         If TeamName(i) <> "" Then
