@@ -9,7 +9,7 @@ Public Class edit1
 
         namecount = 0
 
-        ' On a match, tcheck keeps the index of the matching team.
+        ' On a match, tcheck keeps the index of the matching team; with none it ends at 101.
         For tcheck = 0 To 100
             If nteamname.Text = TeamName(tcheck) Then
                 Exit For
@@ -28,7 +28,7 @@ Public Class edit1
         If nteamname.Text = "" Then
             MsgBox("所属チームを設定してください。", MsgBoxStyle.OkOnly, "設定不完全")
 
-        ElseIf tcheck = 100 Then
+        ElseIf tcheck = 101 Then
             MsgBox("所属チームが存在しないチームです。", MsgBoxStyle.OkOnly, "設定不完全")
 
         ElseIf npname.Text = "" Then
