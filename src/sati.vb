@@ -59,8 +59,8 @@ Public Class sati
 
             For idx = 0 To 5000
                 ' IndexOf matches a part of the name: searching for one character lists every name
-                ' that contains it.
-                If Player(idx).DPName.IndexOf(yoname.Text) <> -1 Then
+                ' that contains it. A slot never read from dat.txt holds Nothing and counts as empty.
+                If If(Player(idx).DPName, "").IndexOf(yoname.Text) <> -1 Then
                     pns.Items.Add(Player(idx).DPName & "　(" & Player(idx).DPTeam & ")")
                     dss.Items.Add(Player(idx).DPDK)
                     hityos.Items.Add(Player(idx).DPHityo)
