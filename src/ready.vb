@@ -132,8 +132,11 @@ Public Class ready
             ov(orderv.SelectedIndex, 6) = darituv.Text
             ov(orderv.SelectedIndex, 7) = sansinv.Text
             ' After this insert the list holds ten entries until the old name is removed. The
-            ' selection is assumed to move down onto the old name.
-            orderv.Items.Insert(orderv.SelectedIndex, fselectv.Text)
+            ' selection is moved down onto the old name here, as Windows does by itself and Mono
+            ' does not.
+            Dim s As Integer = orderv.SelectedIndex
+            orderv.Items.Insert(s, fselectv.Text)
+            orderv.SelectedIndex = s + 1
             ' The index is 9 only when the last slot (row 8) was replaced. In that case the
             ' selection stays on row 8 instead of stepping past the end. For any other row it
             ' advances one row.
@@ -168,7 +171,9 @@ Public Class ready
             oh(orderh.SelectedIndex, 5) = tyoudah.Text
             oh(orderh.SelectedIndex, 6) = darituh.Text
             oh(orderh.SelectedIndex, 7) = sansinh.Text
-            orderh.Items.Insert(orderh.SelectedIndex, fselecth.Text)
+            Dim s As Integer = orderh.SelectedIndex
+            orderh.Items.Insert(s, fselecth.Text)
+            orderh.SelectedIndex = s + 1
             If Not (orderh.SelectedIndex = 9) Then
                 Dim y As Integer = orderh.SelectedIndex
                 orderh.Items.RemoveAt(orderh.SelectedIndex)
