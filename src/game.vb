@@ -224,6 +224,17 @@ Public Class game
     End Sub
 
     ''' <summary>
+    ''' Mono's RichTextBox cannot lay out a log of two lines or more that title.gameload's LoadFile
+    ''' read before this form was first shown, and the program ended; the same log put back as plain
+    ''' text shows. The log holds no formatting, so nothing is lost.
+    ''' </summary>
+    Private Sub game_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim kiroku As String = result.Text
+        result.Clear()
+        result.Text = kiroku
+    End Sub
+
+    ''' <summary>
     ''' Close, not Hide, so that the next 試合モード starts a fresh match.
     ''' </summary>
     Private Sub moti_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles moti.Click

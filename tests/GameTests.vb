@@ -180,6 +180,7 @@ Public Class GameTests
         Start(Walks)
         Pitch(8 * 4 + 1)
         ov(0, 4) = "123"
+        F.game.result.Text = "1回表　T9　ヒット　0点" & vbLf & "1回表　T1　アウト　0点" & vbLf
         Dim before As String = Board() & F.game.kekka.Text & F.game.result.Text
         Assert.StartsWith("1 表 0 1 0 5 0 0 0 True True True V9 HP", before)
         Assert.Equal(1, Press(F.game.sebu, "Cancel").Count)
