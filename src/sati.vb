@@ -6,6 +6,21 @@
 Public Class sati
 
     ''' <summary>
+    ''' Begins (kaisi True) or ends the update of the eight result lists. Mono's ListBox lays out
+    ''' the whole list again on every Items.Add unless it is between BeginUpdate and EndUpdate, so
+    ''' listing all 5001 slots took minutes there.
+    ''' </summary>
+    Private Sub kosin(ByVal kaisi As Boolean)
+        For Each l As ListBox In New ListBox() {pns, dss, hityos, yosis, das, tyos, syutus, ss}
+            If kaisi = True Then
+                l.BeginUpdate()
+            Else
+                l.EndUpdate()
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Name search. A blank name, once confirmed, lists every index 0 to 5000. Any other text lists
     ''' players whose name contains it anywhere, using String.IndexOf.
     ''' </summary>
@@ -27,6 +42,7 @@ Public Class sati
                 tyos.Items.Clear()
                 syutus.Items.Clear()
                 ss.Items.Clear()
+                kosin(True)
 
                 ' Blank-name mode applies no filter at all, so indices whose name is empty are
                 ' added as well.
@@ -43,6 +59,7 @@ Public Class sati
                     ss.Items.Add(Player(idx).DPK)
                 Next
 
+                kosin(False)
                 MsgBox("検索が終わりました。", MsgBoxStyle.OkOnly, _
                        "検索終了")
             End If
@@ -56,6 +73,7 @@ Public Class sati
             tyos.Items.Clear()
             syutus.Items.Clear()
             ss.Items.Clear()
+            kosin(True)
 
             For idx = 0 To 5000
                 ' IndexOf matches a part of the name: searching for one character lists every name
@@ -71,6 +89,7 @@ Public Class sati
                     ss.Items.Add(Player(idx).DPK)
                 End If
             Next
+            kosin(False)
             MsgBox("検索が終わりました。", MsgBoxStyle.OkOnly, _
                        "検索終了")
         End If
@@ -102,6 +121,7 @@ Public Class sati
         tyos.Items.Clear()
         syutus.Items.Clear()
         ss.Items.Clear()
+        kosin(True)
 
         ' The branch is chosen by the literal combo text. A new item added to komoku needs its own
         ' branch with exactly the same text, or it falls through to the 項目不明 message.
@@ -136,6 +156,7 @@ Public Class sati
                     End If
                 Next
             End If
+            kosin(False)
             MsgBox("検索が終わりました。", MsgBoxStyle.OkOnly, _
                "検索終了")
         ElseIf komoku.Text = "被長打率" Then
@@ -167,6 +188,7 @@ Public Class sati
                     End If
                 Next
             End If
+            kosin(False)
             MsgBox("検索が終わりました。", MsgBoxStyle.OkOnly, _
                "検索終了")
         ElseIf komoku.Text = "与死四球率" Then
@@ -199,6 +221,7 @@ Public Class sati
                     End If
                 Next
             End If
+            kosin(False)
             MsgBox("検索が終わりました。", MsgBoxStyle.OkOnly, _
                "検索終了")
         ElseIf komoku.Text = "打率" Then
@@ -231,6 +254,7 @@ Public Class sati
                     End If
                 Next
             End If
+            kosin(False)
             MsgBox("検索が終わりました。", MsgBoxStyle.OkOnly, _
                "検索終了")
         ElseIf komoku.Text = "長打確率" Then
@@ -262,6 +286,7 @@ Public Class sati
                     End If
                 Next
             End If
+            kosin(False)
             MsgBox("検索が終わりました。", MsgBoxStyle.OkOnly, _
                "検索終了")
         ElseIf komoku.Text = "出塁率" Then
@@ -293,6 +318,7 @@ Public Class sati
                     End If
                 Next
             End If
+            kosin(False)
             MsgBox("検索が終わりました。", MsgBoxStyle.OkOnly, _
                "検索終了")
         ElseIf komoku.Text = "三振率" Then
@@ -324,9 +350,11 @@ Public Class sati
                     End If
                 Next
             End If
+            kosin(False)
             MsgBox("検索が終わりました。", MsgBoxStyle.OkOnly, _
                "検索終了")
         Else
+            kosin(False)
             MsgBox("項目名が間違っています。コンボボックスの中から選択してください。", MsgBoxStyle.OkOnly, _
            "項目不明")
         End If
@@ -447,6 +475,7 @@ Public Class sati
         tyos.Items.Clear()
         syutus.Items.Clear()
         ss.Items.Clear()
+        kosin(True)
 
         For idx = 0 To 5000
             If Player(idx).DPTeam = stn.SelectedItem Then
@@ -461,6 +490,7 @@ Public Class sati
             End If
         Next
 
+        kosin(False)
         MsgBox("検索が終わりました。", MsgBoxStyle.OkOnly, _
                "検索終了")
 
