@@ -17,10 +17,9 @@ Public Class edit1
 
         Next
 
-        ' namecount counts every roster entry with this name, so a name matching one existing
-        ' entry still passes; only two or more are rejected.
+        ' namecount counts the other roster entries with this name; X is the record being edited.
         For pcheck = 0 To 5000
-            If npname.Text = Player(pcheck).DPName Then
+            If npname.Text = Player(pcheck).DPName And pcheck <> X Then
                 namecount = namecount + 1
             End If
         Next
@@ -34,7 +33,7 @@ Public Class edit1
         ElseIf npname.Text = "" Then
             MsgBox("名前を設定してください。", MsgBoxStyle.OkOnly, "設定不完全")
 
-        ElseIf namecount >= 2 Then
+        ElseIf namecount >= 1 Then
             MsgBox("既に同じ名前の選手がいます。", MsgBoxStyle.OkOnly, "設定不完全")
 
         ElseIf ndsansin.Text = "" Then

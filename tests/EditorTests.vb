@@ -93,7 +93,6 @@ Public Class EditorTests
         Fill("Z", "New")
         Assert.Equal({"所属チームが存在しないチームです。"}, Press(F.edit1.editok))
         Fill("V", "V1")
-        Player(30).DPName = "V1"
         Assert.Equal({"既に同じ名前の選手がいます。"}, Press(F.edit1.editok))
         F.edit1.can.PerformClick()
         Assert.Equal({"editmain"}, Shown())
@@ -116,10 +115,12 @@ Public Class EditorTests
         F.editmain.edit.PerformClick()
         Assert.Equal({"V2", "1", "7"}, {F.edit1.npname.Text, F.edit1.ndsansin.Text, F.edit1.nsansin.Text})
         F.edit1.nteamname.Text = "H"
-        F.edit1.npname.Text = "V2b"
+        F.edit1.npname.Text = "V3"
         F.edit1.nda.Text = "350"
+        Assert.Equal({"既に同じ名前の選手がいます。"}, Press(F.edit1.editok))
+        F.edit1.npname.Text = "V2"
         Assert.Empty(Press(F.edit1.editok))
-        Assert.Equal({"H", "V2b"}, {Player(1).DPTeam, Player(1).DPName})
+        Assert.Equal({"H", "V2"}, {Player(1).DPTeam, Player(1).DPName})
         Assert.Equal({350, 5}, {Player(1).DPDa, Player(1).DPTyo})
         Assert.DoesNotContain("V2", Items(F.editmain.plist1))
     End Sub
