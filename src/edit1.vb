@@ -36,25 +36,26 @@ Public Class edit1
         ElseIf namecount >= 1 Then
             MsgBox("既に同じ名前の選手がいます。", MsgBoxStyle.OkOnly, "設定不完全")
 
-        ElseIf ndsansin.Text = "" Then
+        ' IsNumeric is False for a blank field and for text such as "1 2" that CInt below cannot read.
+        ElseIf Not IsNumeric(ndsansin.Text) Then
             MsgBox("奪三振率を設定してください。", MsgBoxStyle.OkOnly, "設定不完全")
 
-        ElseIf nhityo.Text = "" Then
+        ElseIf Not IsNumeric(nhityo.Text) Then
             MsgBox("被長打率を設定してください。", MsgBoxStyle.OkOnly, "設定不完全")
 
-        ElseIf nyosi.Text = "" Then
+        ElseIf Not IsNumeric(nyosi.Text) Then
             MsgBox("与四球率を設定してください。", MsgBoxStyle.OkOnly, "設定不完全")
 
-        ElseIf nda.Text = "" Then
+        ElseIf Not IsNumeric(nda.Text) Then
             MsgBox("打率を設定してください。", MsgBoxStyle.OkOnly, "設定不完全")
 
-        ElseIf ntyo.Text = "" Then
+        ElseIf Not IsNumeric(ntyo.Text) Then
             MsgBox("長打率を設定してください。", MsgBoxStyle.OkOnly, "設定不完全")
 
-        ElseIf nsyutu.Text = "" Then
+        ElseIf Not IsNumeric(nsyutu.Text) Then
             MsgBox("出塁率を設定してください。", MsgBoxStyle.OkOnly, "設定不完全")
 
-        ElseIf nsansin.Text = "" Then
+        ElseIf Not IsNumeric(nsansin.Text) Then
             MsgBox("三振率を設定してください。", MsgBoxStyle.OkOnly, "設定不完全")
 
         Else

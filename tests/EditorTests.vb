@@ -86,7 +86,7 @@ Public Class EditorTests
     Sub PlayerWindowChecksItsFieldsAndCancels()
         F.editmain.newP.PerformClick()
         Fill("V", "New")
-        F.edit1.nda.Text = ""
+        F.edit1.nda.Text = "1 2"
         Assert.Equal({"打率を設定してください。"}, Press(F.edit1.editok))
         Fill("", "New")
         Assert.Equal({"所属チームを設定してください。"}, Press(F.edit1.editok))
