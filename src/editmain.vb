@@ -106,6 +106,8 @@ Public Class editmain
         ' also covers that case.
         If team1.SelectedItem = team2.SelectedItem Then
             MsgBox("同じチームでの選手の移動はできません。", , "同チーム選択")
+        ElseIf team2.SelectedItem Is Nothing Then
+            MsgBox("移動先のチームを選択してください。", , "チーム未選択")
         ElseIf X >= 5000 OrElse Player(X).DPName = "" Then
             MsgBox("選手を選択してください。", , "選手未選択")
         Else
@@ -130,6 +132,8 @@ Public Class editmain
         Next
         If team1.SelectedItem = team2.SelectedItem Then
             MsgBox("同じチームでの選手の移動はできません。", , "同チーム選択")
+        ElseIf team1.SelectedItem Is Nothing Then
+            MsgBox("移動先のチームを選択してください。", , "チーム未選択")
         ElseIf X >= 5000 OrElse Player(X).DPName = "" Then
             MsgBox("選手を選択してください。", , "選手未選択")
         Else

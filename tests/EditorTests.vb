@@ -152,8 +152,9 @@ Public Class EditorTests
     <Fact>
     Sub MoveNeedsTwoTeamsAndAPlayer()
         F.editmain.team1.SelectedItem = "V"
-        F.editmain.team2.SelectedItem = "V"
         F.editmain.plist1.SelectedItem = "V1"
+        Assert.Equal({"移動先のチームを選択してください。"}, Press(F.editmain.moveR))
+        F.editmain.team2.SelectedItem = "V"
         Assert.Equal({"同じチームでの選手の移動はできません。"}, Press(F.editmain.moveR))
         Assert.Equal({"同じチームでの選手の移動はできません。"}, Press(F.editmain.moveL))
         F.editmain.team2.SelectedItem = "H"
