@@ -50,7 +50,7 @@ Public Class editmain
             MsgBox("これ以上選手を登録できません。他の選手を削除してください。", , "新規選手登録不可")
         Else
             '選手登録ウィンドウへ
-            For Y = 0 To 99
+            For Y = 0 To 100
                 If TeamName(Y) <> "" Then
                     edit1.nteamname.Items.Add(TeamName(Y))
                 End If
@@ -86,7 +86,7 @@ Public Class editmain
             edit1.nsyutu.Text = Player(X).DPSyutu
             edit1.nsansin.Text = Player(X).DPK
             '選手登録ウィンドウへ
-            For Y = 0 To 99
+            For Y = 0 To 100
                 If TeamName(Y) <> "" Then
                     edit1.nteamname.Items.Add(TeamName(Y))
                 End If
@@ -207,7 +207,7 @@ Public Class editmain
             For Z = 0 To 100
                 If TeamName(Z) = team1.SelectedItem Then Exit For
             Next
-            If Z >= 100 OrElse TeamName(Z) = "" Then
+            If Z > 100 OrElse TeamName(Z) = "" Then
                 MsgBox("チームを選択してください。チーム名を変更できるのは選択チーム１のリストで選択したチームになります。", , "チーム未選択")
             Else
                 '選手一覧で所属してるチームを全て探す
@@ -312,7 +312,7 @@ Public Class editmain
 
     Private Sub kensaku_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles kensaku.Click
         Dim Y As Integer
-        For Y = 0 To 99
+        For Y = 0 To 100
             If TeamName(Y) <> "" Then
                 sati.stn.Items.Add(TeamName(Y))
             End If

@@ -9,8 +9,7 @@ Public Class title
     Private Sub goedit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles goedit.Click
         editmain.team1.Items.Clear()
         editmain.team2.Items.Clear()
-        ' Runs to 100, matching the 101 names read in title_Load. The match-mode lists below stop
-        ' at 99.
+        ' Runs to 100, matching the 101 names read in title_Load, as do the match-mode lists below.
         For i As Integer = 0 To 100 Step 1
             ' Nothing compares equal to "" in Visual Basic, so both empty and unread names are
             ' skipped.
@@ -25,7 +24,7 @@ Public Class title
     End Sub
 
     Private Sub siai_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles siai.Click
-        For i As Integer = 0 To 99 Step 1
+        For i As Integer = 0 To 100 Step 1
             If TeamName(i) <> "" Then
                 ready.vteamname.Items.Add(TeamName(i))
                 ready.hteamname.Items.Add(TeamName(i))
@@ -271,7 +270,7 @@ Public Class title
                         game.nsyuturui.Text = oh(Val(game.djh.Text) Mod 9, 4)
                         game.ntyouda.Text = oh(Val(game.djh.Text) Mod 9, 5)
                     End If
-                    For i = 0 To 99 Step 1
+                    For i = 0 To 100 Step 1
                         If TeamName(i) <> "" Then
                             ready.vteamname.Items.Add(TeamName(i))
                             ready.hteamname.Items.Add(TeamName(i))
