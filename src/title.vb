@@ -160,9 +160,9 @@ Public Class title
                     game.butter.Text = strReader.ReadLine()
                     game.kekka.Text = strReader.ReadLine()
                     ' File.Exists checks only gamedat.txt, so resultdat.rtf must sit beside it or
-                    ' this load fails.
-                    game.result.LoadFile(folderPath & "\bassballsim\resultdat.rtf", RichTextBoxStreamType.RichText)
+                    ' this load fails; the reader is closed first, so a failure leaves gamedat.txt free.
                     strReader.Close()
+                    game.result.LoadFile(folderPath & "\bassballsim\resultdat.rtf", RichTextBoxStreamType.RichText)
 
                     ' Team lists are filled only later, at the end of this branch, so these names
                     ' are set before their combo boxes contain them.
