@@ -31,9 +31,8 @@ Public Class sati
         ' The confirmation comes only for a blank box. If the user cancels, the lists keep their
         ' earlier contents.
         If yoname.Text = "" Then
-            Dim A As MsgBoxResult = MsgBox("検索する文字列を入力しない場合、全選手を表示しますがよろしいですか？", MsgBoxStyle.OkCancel, _
-                        "全選手表示")
-            If A = MsgBoxResult.Ok Then
+            If MsgBox("検索する文字列を入力しない場合、全選手を表示しますがよろしいですか？", MsgBoxStyle.OkCancel, _
+                        "全選手表示") = MsgBoxResult.Ok Then
                 pns.Items.Clear()
                 dss.Items.Clear()
                 hityos.Items.Clear()
@@ -104,7 +103,7 @@ Public Class sati
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
-        Dim idxA, idxB, idxC, idxD, idxE, idxF, idxG, idxH, idxI, idxJ, idxK, idxL, idxM, idxN As Integer
+        Dim idx As Integer
 
         ' An empty threshold becomes 0 so that CDbl below gets a number.
         If wari.Text = "" Then
@@ -127,32 +126,32 @@ Public Class sati
         ' branch with exactly the same text, or it falls through to the 項目不明 message.
         If komoku.Text = "奪三振率" Then
             If ijo.Checked = True Then
-                For idxA = 0 To 5000
-                    If Player(idxA).DPDK >= CDbl(wari.Text) Then
-                        pns.Items.Add(Player(idxA).DPName & "(" & Player(idxA).DPTeam & ")")
-                        dss.Items.Add(Player(idxA).DPDK)
-                        hityos.Items.Add(Player(idxA).DPHityo)
-                        yosis.Items.Add(Player(idxA).DPYosi)
-                        das.Items.Add(Player(idxA).DPDa)
-                        tyos.Items.Add(Player(idxA).DPTyo)
-                        syutus.Items.Add(Player(idxA).DPSyutu)
-                        ss.Items.Add(Player(idxA).DPK)
+                For idx = 0 To 5000
+                    If Player(idx).DPDK >= CDbl(wari.Text) Then
+                        pns.Items.Add(Player(idx).DPName & "(" & Player(idx).DPTeam & ")")
+                        dss.Items.Add(Player(idx).DPDK)
+                        hityos.Items.Add(Player(idx).DPHityo)
+                        yosis.Items.Add(Player(idx).DPYosi)
+                        das.Items.Add(Player(idx).DPDa)
+                        tyos.Items.Add(Player(idx).DPTyo)
+                        syutus.Items.Add(Player(idx).DPSyutu)
+                        ss.Items.Add(Player(idx).DPK)
                     End If
                 Next
             Else
-                For idxB = 0 To 5000
+                For idx = 0 To 5000
                     ' The 以下 branch also needs a non-empty name and a non-zero 奪三振率. Without
                     ' these, unnamed slots and players with no value would match any threshold.
                     ' The 以上 branch checks only the threshold.
-                    If Player(idxB).DPDK <= CDbl(wari.Text) AndAlso Player(idxB).DPName <> "" AndAlso Player(idxB).DPDK <> 0 Then
-                        pns.Items.Add(Player(idxB).DPName & "(" & Player(idxB).DPTeam & ")")
-                        dss.Items.Add(Player(idxB).DPDK)
-                        hityos.Items.Add(Player(idxB).DPHityo)
-                        yosis.Items.Add(Player(idxB).DPYosi)
-                        das.Items.Add(Player(idxB).DPDa)
-                        tyos.Items.Add(Player(idxB).DPTyo)
-                        syutus.Items.Add(Player(idxB).DPSyutu)
-                        ss.Items.Add(Player(idxB).DPK)
+                    If Player(idx).DPDK <= CDbl(wari.Text) AndAlso Player(idx).DPName <> "" AndAlso Player(idx).DPDK <> 0 Then
+                        pns.Items.Add(Player(idx).DPName & "(" & Player(idx).DPTeam & ")")
+                        dss.Items.Add(Player(idx).DPDK)
+                        hityos.Items.Add(Player(idx).DPHityo)
+                        yosis.Items.Add(Player(idx).DPYosi)
+                        das.Items.Add(Player(idx).DPDa)
+                        tyos.Items.Add(Player(idx).DPTyo)
+                        syutus.Items.Add(Player(idx).DPSyutu)
+                        ss.Items.Add(Player(idx).DPK)
                     End If
                 Next
             End If
@@ -161,30 +160,30 @@ Public Class sati
                "検索終了")
         ElseIf komoku.Text = "被長打率" Then
             If ijo.Checked = True Then
-                For idxC = 0 To 5000
-                    If Player(idxC).DPHityo >= CDbl(wari.Text) Then
-                        pns.Items.Add(Player(idxC).DPName & "(" & Player(idxC).DPTeam & ")")
-                        dss.Items.Add(Player(idxC).DPDK)
-                        hityos.Items.Add(Player(idxC).DPHityo)
-                        yosis.Items.Add(Player(idxC).DPYosi)
-                        das.Items.Add(Player(idxC).DPDa)
-                        tyos.Items.Add(Player(idxC).DPTyo)
-                        syutus.Items.Add(Player(idxC).DPSyutu)
-                        ss.Items.Add(Player(idxC).DPK)
+                For idx = 0 To 5000
+                    If Player(idx).DPHityo >= CDbl(wari.Text) Then
+                        pns.Items.Add(Player(idx).DPName & "(" & Player(idx).DPTeam & ")")
+                        dss.Items.Add(Player(idx).DPDK)
+                        hityos.Items.Add(Player(idx).DPHityo)
+                        yosis.Items.Add(Player(idx).DPYosi)
+                        das.Items.Add(Player(idx).DPDa)
+                        tyos.Items.Add(Player(idx).DPTyo)
+                        syutus.Items.Add(Player(idx).DPSyutu)
+                        ss.Items.Add(Player(idx).DPK)
                     End If
                 Next
             Else
-                For idxD = 0 To 5000
+                For idx = 0 To 5000
                     ' The empty-name and zero-value exclusions here match the 奪三振率 以下 branch.
-                    If Player(idxD).DPHityo <= CDbl(wari.Text) AndAlso Player(idxD).DPName <> "" AndAlso Player(idxD).DPHityo <> 0 Then
-                        pns.Items.Add(Player(idxD).DPName & "(" & Player(idxD).DPTeam & ")")
-                        dss.Items.Add(Player(idxD).DPDK)
-                        hityos.Items.Add(Player(idxD).DPHityo)
-                        yosis.Items.Add(Player(idxD).DPYosi)
-                        das.Items.Add(Player(idxD).DPDa)
-                        tyos.Items.Add(Player(idxD).DPTyo)
-                        syutus.Items.Add(Player(idxD).DPSyutu)
-                        ss.Items.Add(Player(idxD).DPK)
+                    If Player(idx).DPHityo <= CDbl(wari.Text) AndAlso Player(idx).DPName <> "" AndAlso Player(idx).DPHityo <> 0 Then
+                        pns.Items.Add(Player(idx).DPName & "(" & Player(idx).DPTeam & ")")
+                        dss.Items.Add(Player(idx).DPDK)
+                        hityos.Items.Add(Player(idx).DPHityo)
+                        yosis.Items.Add(Player(idx).DPYosi)
+                        das.Items.Add(Player(idx).DPDa)
+                        tyos.Items.Add(Player(idx).DPTyo)
+                        syutus.Items.Add(Player(idx).DPSyutu)
+                        ss.Items.Add(Player(idx).DPK)
                     End If
                 Next
             End If
@@ -193,31 +192,31 @@ Public Class sati
                "検索終了")
         ElseIf komoku.Text = "与死四球率" Then
             If ijo.Checked = True Then
-                For idxE = 0 To 5000
-                    If Player(idxE).DPYosi >= CDbl(wari.Text) Then
-                        pns.Items.Add(Player(idxE).DPName & "(" & Player(idxE).DPTeam & ")")
-                        dss.Items.Add(Player(idxE).DPDK)
-                        hityos.Items.Add(Player(idxE).DPHityo)
-                        yosis.Items.Add(Player(idxE).DPYosi)
-                        das.Items.Add(Player(idxE).DPDa)
-                        tyos.Items.Add(Player(idxE).DPTyo)
-                        syutus.Items.Add(Player(idxE).DPSyutu)
-                        ss.Items.Add(Player(idxE).DPK)
+                For idx = 0 To 5000
+                    If Player(idx).DPYosi >= CDbl(wari.Text) Then
+                        pns.Items.Add(Player(idx).DPName & "(" & Player(idx).DPTeam & ")")
+                        dss.Items.Add(Player(idx).DPDK)
+                        hityos.Items.Add(Player(idx).DPHityo)
+                        yosis.Items.Add(Player(idx).DPYosi)
+                        das.Items.Add(Player(idx).DPDa)
+                        tyos.Items.Add(Player(idx).DPTyo)
+                        syutus.Items.Add(Player(idx).DPSyutu)
+                        ss.Items.Add(Player(idx).DPK)
                     End If
                 Next
             Else
-                For idxF = 0 To 5000
+                For idx = 0 To 5000
                     ' Same exclusions as the other 以下 branches: empty names and zero values are
                     ' left out.
-                    If Player(idxF).DPYosi <= CDbl(wari.Text) AndAlso Player(idxF).DPName <> "" AndAlso Player(idxF).DPYosi <> 0 Then
-                        pns.Items.Add(Player(idxF).DPName & "(" & Player(idxF).DPTeam & ")")
-                        dss.Items.Add(Player(idxF).DPDK)
-                        hityos.Items.Add(Player(idxF).DPHityo)
-                        yosis.Items.Add(Player(idxF).DPYosi)
-                        das.Items.Add(Player(idxF).DPDa)
-                        tyos.Items.Add(Player(idxF).DPTyo)
-                        syutus.Items.Add(Player(idxF).DPSyutu)
-                        ss.Items.Add(Player(idxF).DPK)
+                    If Player(idx).DPYosi <= CDbl(wari.Text) AndAlso Player(idx).DPName <> "" AndAlso Player(idx).DPYosi <> 0 Then
+                        pns.Items.Add(Player(idx).DPName & "(" & Player(idx).DPTeam & ")")
+                        dss.Items.Add(Player(idx).DPDK)
+                        hityos.Items.Add(Player(idx).DPHityo)
+                        yosis.Items.Add(Player(idx).DPYosi)
+                        das.Items.Add(Player(idx).DPDa)
+                        tyos.Items.Add(Player(idx).DPTyo)
+                        syutus.Items.Add(Player(idx).DPSyutu)
+                        ss.Items.Add(Player(idx).DPK)
                     End If
                 Next
             End If
@@ -226,31 +225,31 @@ Public Class sati
                "検索終了")
         ElseIf komoku.Text = "打率" Then
             If ijo.Checked = True Then
-                For idxG = 0 To 5000
-                    If Player(idxG).DPDa >= CDbl(wari.Text) Then
-                        pns.Items.Add(Player(idxG).DPName & "(" & Player(idxG).DPTeam & ")")
-                        dss.Items.Add(Player(idxG).DPDK)
-                        hityos.Items.Add(Player(idxG).DPHityo)
-                        yosis.Items.Add(Player(idxG).DPYosi)
-                        das.Items.Add(Player(idxG).DPDa)
-                        tyos.Items.Add(Player(idxG).DPTyo)
-                        syutus.Items.Add(Player(idxG).DPSyutu)
-                        ss.Items.Add(Player(idxG).DPK)
+                For idx = 0 To 5000
+                    If Player(idx).DPDa >= CDbl(wari.Text) Then
+                        pns.Items.Add(Player(idx).DPName & "(" & Player(idx).DPTeam & ")")
+                        dss.Items.Add(Player(idx).DPDK)
+                        hityos.Items.Add(Player(idx).DPHityo)
+                        yosis.Items.Add(Player(idx).DPYosi)
+                        das.Items.Add(Player(idx).DPDa)
+                        tyos.Items.Add(Player(idx).DPTyo)
+                        syutus.Items.Add(Player(idx).DPSyutu)
+                        ss.Items.Add(Player(idx).DPK)
                     End If
                 Next
             Else
-                For idxH = 0 To 5000
+                For idx = 0 To 5000
                     ' For 打率 only empty names are excluded, so a player whose 打率 is 0 is still
                     ' listed.
-                    If Player(idxH).DPDa <= CDbl(wari.Text) AndAlso Player(idxH).DPName <> "" Then
-                        pns.Items.Add(Player(idxH).DPName & "(" & Player(idxH).DPTeam & ")")
-                        dss.Items.Add(Player(idxH).DPDK)
-                        hityos.Items.Add(Player(idxH).DPHityo)
-                        yosis.Items.Add(Player(idxH).DPYosi)
-                        das.Items.Add(Player(idxH).DPDa)
-                        tyos.Items.Add(Player(idxH).DPTyo)
-                        syutus.Items.Add(Player(idxH).DPSyutu)
-                        ss.Items.Add(Player(idxH).DPK)
+                    If Player(idx).DPDa <= CDbl(wari.Text) AndAlso Player(idx).DPName <> "" Then
+                        pns.Items.Add(Player(idx).DPName & "(" & Player(idx).DPTeam & ")")
+                        dss.Items.Add(Player(idx).DPDK)
+                        hityos.Items.Add(Player(idx).DPHityo)
+                        yosis.Items.Add(Player(idx).DPYosi)
+                        das.Items.Add(Player(idx).DPDa)
+                        tyos.Items.Add(Player(idx).DPTyo)
+                        syutus.Items.Add(Player(idx).DPSyutu)
+                        ss.Items.Add(Player(idx).DPK)
                     End If
                 Next
             End If
@@ -259,30 +258,30 @@ Public Class sati
                "検索終了")
         ElseIf komoku.Text = "長打確率" Then
             If ijo.Checked = True Then
-                For idxI = 0 To 5000
-                    If Player(idxI).DPTyo >= CDbl(wari.Text) Then
-                        pns.Items.Add(Player(idxI).DPName & "(" & Player(idxI).DPTeam & ")")
-                        dss.Items.Add(Player(idxI).DPDK)
-                        hityos.Items.Add(Player(idxI).DPHityo)
-                        yosis.Items.Add(Player(idxI).DPYosi)
-                        das.Items.Add(Player(idxI).DPDa)
-                        tyos.Items.Add(Player(idxI).DPTyo)
-                        syutus.Items.Add(Player(idxI).DPSyutu)
-                        ss.Items.Add(Player(idxI).DPK)
+                For idx = 0 To 5000
+                    If Player(idx).DPTyo >= CDbl(wari.Text) Then
+                        pns.Items.Add(Player(idx).DPName & "(" & Player(idx).DPTeam & ")")
+                        dss.Items.Add(Player(idx).DPDK)
+                        hityos.Items.Add(Player(idx).DPHityo)
+                        yosis.Items.Add(Player(idx).DPYosi)
+                        das.Items.Add(Player(idx).DPDa)
+                        tyos.Items.Add(Player(idx).DPTyo)
+                        syutus.Items.Add(Player(idx).DPSyutu)
+                        ss.Items.Add(Player(idx).DPK)
                     End If
                 Next
             Else
-                For idxJ = 0 To 5000
+                For idx = 0 To 5000
                     ' Only empty names are excluded, so a 長打確率 of 0 still matches.
-                    If Player(idxJ).DPTyo <= CDbl(wari.Text) AndAlso Player(idxJ).DPName <> "" Then
-                        pns.Items.Add(Player(idxJ).DPName & "(" & Player(idxJ).DPTeam & ")")
-                        dss.Items.Add(Player(idxJ).DPDK)
-                        hityos.Items.Add(Player(idxJ).DPHityo)
-                        yosis.Items.Add(Player(idxJ).DPYosi)
-                        das.Items.Add(Player(idxJ).DPDa)
-                        tyos.Items.Add(Player(idxJ).DPTyo)
-                        syutus.Items.Add(Player(idxJ).DPSyutu)
-                        ss.Items.Add(Player(idxJ).DPK)
+                    If Player(idx).DPTyo <= CDbl(wari.Text) AndAlso Player(idx).DPName <> "" Then
+                        pns.Items.Add(Player(idx).DPName & "(" & Player(idx).DPTeam & ")")
+                        dss.Items.Add(Player(idx).DPDK)
+                        hityos.Items.Add(Player(idx).DPHityo)
+                        yosis.Items.Add(Player(idx).DPYosi)
+                        das.Items.Add(Player(idx).DPDa)
+                        tyos.Items.Add(Player(idx).DPTyo)
+                        syutus.Items.Add(Player(idx).DPSyutu)
+                        ss.Items.Add(Player(idx).DPK)
                     End If
                 Next
             End If
@@ -291,30 +290,30 @@ Public Class sati
                "検索終了")
         ElseIf komoku.Text = "出塁率" Then
             If ijo.Checked = True Then
-                For idxK = 0 To 5000
-                    If Player(idxK).DPSyutu >= CDbl(wari.Text) Then
-                        pns.Items.Add(Player(idxK).DPName & "(" & Player(idxK).DPTeam & ")")
-                        dss.Items.Add(Player(idxK).DPDK)
-                        hityos.Items.Add(Player(idxK).DPHityo)
-                        yosis.Items.Add(Player(idxK).DPYosi)
-                        das.Items.Add(Player(idxK).DPDa)
-                        tyos.Items.Add(Player(idxK).DPTyo)
-                        syutus.Items.Add(Player(idxK).DPSyutu)
-                        ss.Items.Add(Player(idxK).DPK)
+                For idx = 0 To 5000
+                    If Player(idx).DPSyutu >= CDbl(wari.Text) Then
+                        pns.Items.Add(Player(idx).DPName & "(" & Player(idx).DPTeam & ")")
+                        dss.Items.Add(Player(idx).DPDK)
+                        hityos.Items.Add(Player(idx).DPHityo)
+                        yosis.Items.Add(Player(idx).DPYosi)
+                        das.Items.Add(Player(idx).DPDa)
+                        tyos.Items.Add(Player(idx).DPTyo)
+                        syutus.Items.Add(Player(idx).DPSyutu)
+                        ss.Items.Add(Player(idx).DPK)
                     End If
                 Next
             Else
-                For idxL = 0 To 5000
+                For idx = 0 To 5000
                     ' Only empty names are excluded, so an 出塁率 of 0 still matches.
-                    If Player(idxL).DPSyutu <= CDbl(wari.Text) AndAlso Player(idxL).DPName <> "" Then
-                        pns.Items.Add(Player(idxL).DPName & "(" & Player(idxL).DPTeam & ")")
-                        dss.Items.Add(Player(idxL).DPDK)
-                        hityos.Items.Add(Player(idxL).DPHityo)
-                        yosis.Items.Add(Player(idxL).DPYosi)
-                        das.Items.Add(Player(idxL).DPDa)
-                        tyos.Items.Add(Player(idxL).DPTyo)
-                        syutus.Items.Add(Player(idxL).DPSyutu)
-                        ss.Items.Add(Player(idxL).DPK)
+                    If Player(idx).DPSyutu <= CDbl(wari.Text) AndAlso Player(idx).DPName <> "" Then
+                        pns.Items.Add(Player(idx).DPName & "(" & Player(idx).DPTeam & ")")
+                        dss.Items.Add(Player(idx).DPDK)
+                        hityos.Items.Add(Player(idx).DPHityo)
+                        yosis.Items.Add(Player(idx).DPYosi)
+                        das.Items.Add(Player(idx).DPDa)
+                        tyos.Items.Add(Player(idx).DPTyo)
+                        syutus.Items.Add(Player(idx).DPSyutu)
+                        ss.Items.Add(Player(idx).DPK)
                     End If
                 Next
             End If
@@ -323,30 +322,30 @@ Public Class sati
                "検索終了")
         ElseIf komoku.Text = "三振率" Then
             If ijo.Checked = True Then
-                For idxM = 0 To 5000
-                    If Player(idxM).DPK >= CDbl(wari.Text) Then
-                        pns.Items.Add(Player(idxM).DPName & "(" & Player(idxM).DPTeam & ")")
-                        dss.Items.Add(Player(idxM).DPDK)
-                        hityos.Items.Add(Player(idxM).DPHityo)
-                        yosis.Items.Add(Player(idxM).DPYosi)
-                        das.Items.Add(Player(idxM).DPDa)
-                        tyos.Items.Add(Player(idxM).DPTyo)
-                        syutus.Items.Add(Player(idxM).DPSyutu)
-                        ss.Items.Add(Player(idxM).DPK)
+                For idx = 0 To 5000
+                    If Player(idx).DPK >= CDbl(wari.Text) Then
+                        pns.Items.Add(Player(idx).DPName & "(" & Player(idx).DPTeam & ")")
+                        dss.Items.Add(Player(idx).DPDK)
+                        hityos.Items.Add(Player(idx).DPHityo)
+                        yosis.Items.Add(Player(idx).DPYosi)
+                        das.Items.Add(Player(idx).DPDa)
+                        tyos.Items.Add(Player(idx).DPTyo)
+                        syutus.Items.Add(Player(idx).DPSyutu)
+                        ss.Items.Add(Player(idx).DPK)
                     End If
                 Next
             Else
-                For idxN = 0 To 5000
+                For idx = 0 To 5000
                     ' Only empty names are excluded, so a 三振率 of 0 still matches.
-                    If Player(idxN).DPK <= CDbl(wari.Text) AndAlso Player(idxN).DPName <> "" Then
-                        pns.Items.Add(Player(idxN).DPName & "(" & Player(idxN).DPTeam & ")")
-                        dss.Items.Add(Player(idxN).DPDK)
-                        hityos.Items.Add(Player(idxN).DPHityo)
-                        yosis.Items.Add(Player(idxN).DPYosi)
-                        das.Items.Add(Player(idxN).DPDa)
-                        tyos.Items.Add(Player(idxN).DPTyo)
-                        syutus.Items.Add(Player(idxN).DPSyutu)
-                        ss.Items.Add(Player(idxN).DPK)
+                    If Player(idx).DPK <= CDbl(wari.Text) AndAlso Player(idx).DPName <> "" Then
+                        pns.Items.Add(Player(idx).DPName & "(" & Player(idx).DPTeam & ")")
+                        dss.Items.Add(Player(idx).DPDK)
+                        hityos.Items.Add(Player(idx).DPHityo)
+                        yosis.Items.Add(Player(idx).DPYosi)
+                        das.Items.Add(Player(idx).DPDa)
+                        tyos.Items.Add(Player(idx).DPTyo)
+                        syutus.Items.Add(Player(idx).DPSyutu)
+                        ss.Items.Add(Player(idx).DPK)
                     End If
                 Next
             End If
