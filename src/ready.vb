@@ -80,7 +80,6 @@ Public Class ready
     End Sub
 
     Private Sub fselectv_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fselectv.SelectedIndexChanged
-        Dim y As Integer = 0
         Dim x As Integer = 0
         For x = 0 To 5000
             If Player(x).DPName = fselectv.SelectedItem Then
@@ -97,7 +96,6 @@ Public Class ready
     End Sub
 
     Private Sub fselecth_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fselecth.SelectedIndexChanged
-        Dim y As Integer = 0
         Dim x As Integer = 0
         For x = 0 To 5000
             If Player(x).DPName = fselecth.SelectedItem Then
@@ -209,8 +207,8 @@ Public Class ready
     Private Sub bigin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bigin.Click
 
         Dim dnasi As Integer = 0
-        Dim pvnasi As Integer = 0
-        Dim phnasi As Integer = 0
+        Dim pvari As Integer = 0
+        Dim phari As Integer = 0
         ' Rows 0 to 9 are checked for both teams, so all nine batters and both pitchers must have
         ' a name.
         For x = 0 To 9
@@ -223,12 +221,12 @@ Public Class ready
             ' Only rows 0 to 8 are searched. Without DH, each pitcher's name must also appear in
             ' that team's batting order.
             For x = 0 To 8
-                If Pselectv.Text = ov(x, 0) Then pvnasi = 1
-                If Pselecth.Text = oh(x, 0) Then phnasi = 1
+                If Pselectv.Text = ov(x, 0) Then pvari = 1
+                If Pselecth.Text = oh(x, 0) Then phari = 1
             Next
             ' This message does not stop the method. The settings below are still written to game,
             ' and the final block keeps the game hidden until both pitchers are in their orders.
-            If pvnasi = 0 Or phnasi = 0 Then
+            If pvari = 0 Or phari = 0 Then
                 MsgBox("ＤＨなしの場合はオーダーにピッチャーを入れてください。", , "オーダー不完全")
             End If
         End If
@@ -513,7 +511,7 @@ Public Class ready
                 ' Without DH, the game opens only if both pitchers were found in their batting
                 ' orders. Otherwise this form stays visible and the user can correct the order.
                 If dhari.Checked = False Then
-                    If pvnasi = 1 And phnasi = 1 Then
+                    If pvari = 1 And phari = 1 Then
                         game.kekka.Text = "プレイ！"
                         game.Location = Me.Location
                         game.Show()
